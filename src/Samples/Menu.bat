@@ -1,0 +1,15 @@
+@ECHO OFF
+ECHO 1. Say hello
+ECHO 2. Show the date
+ECHO 3. Quit
+SET /P CHOICE=Choose 1, 2 or 3: 
+IF "%CHOICE%"=="1" GOTO HELLO
+IF "%CHOICE%"=="2" GOTO SHOWDATE
+GOTO DONE
+:HELLO
+ECHO Hello!
+GOTO DONE
+:SHOWDATE
+ECHO Today is %DATE%
+:DONE
+PAUSE

@@ -16,6 +16,8 @@ Public Class Form1
         commandCenter.Show()
         Panel1.Controls.Add(commandCenter)
         commandCenter.Dock = DockStyle.Fill
+        ' An MDI child's Show waits for its parent to be visible, so it is shown again then.
+        AddHandler Shown, Sub() commandCenter.Show()
     End Sub
 
     Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click

@@ -218,6 +218,22 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub Saving_one_setting_on_a_fresh_profile_keeps_the_others_for_the_next_start()
+        Ui.Run(Sub()
+                   ' Mono keeps the user settings in <local app data>/<company>/<assembly>_<evidence>/user.config.
+                   Dim local = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+                   For Each saved In local.GetDirectories().SelectMany(Function(company) company.GetDirectories("WindowsApplication1.Tests_*"))
+                       File.Delete(Path.Combine(saved.FullName, "user.config"))
+                   Next
+                   MySettings.Default.Reload()
+                   Ui.Editor().ToolStripButton2.PerformClick()
+                   MySettings.Default.Reload()
+                   Assert.False(MySettings.Default.commandcenter)
+                   Assert.Equal({Color.Black, Color.LawnGreen}, {MySettings.Default.color_back, MySettings.Default.color_text})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Toolbar_button_7_shows_and_hides_Form3()
         Ui.Run(Sub()
                    Dim editor = Ui.Editor()

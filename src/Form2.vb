@@ -47,10 +47,10 @@ Public Class Form2
     ''' snippet from both places, and reordering the designer list needs no change here.
     ''' </summary>
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs) Handles ListBox1.DoubleClick
-        ' The separator row inserts nothing, but Form1.Focus below still runs. This string must
-        ' stay identical to the separator item in the designer list. Otherwise a double click on
-        ' it falls to the Else branch and inserts the dashes as a line.
-        If ListBox1.SelectedItem = "---------------------------" Or Nothing Then
+        ' The separator row, or no selection at all, inserts nothing, but Form1.Focus below still
+        ' runs. This string must stay identical to the separator item in the designer list.
+        ' Otherwise a double click on it falls to the Else branch and inserts the dashes as a line.
+        If ListBox1.SelectedItem = "---------------------------" Or ListBox1.SelectedItem Is Nothing Then
 
         ElseIf ListBox1.SelectedItem = "%%" Then
             ' "%%" is only the list label. A placeholder name wrapped in percent signs goes in,
@@ -536,7 +536,7 @@ Public Class Form2
             Label1.Text = "Jump to a label or subroutine"
         End If
         If ListBox1.SelectedItem = "GPRESULT" Then
-            Label1.Text = "Enable display of extended character set in graphics mode"
+            Label1.Text = "Display the Group Policy settings applied to a user and computer (RSoP)"
         End If
         If ListBox1.SelectedItem = "GRAFTABL" Then
             Label1.Text = "Enable display of extended character set in graphics mode"
@@ -638,7 +638,7 @@ Public Class Form2
             Label1.Text = "Command line network configuration tool for Windows XP and later"
         End If
         If ListBox1.SelectedItem = "NETSTAT" Then
-            Label1.Text = "Command line NetBIOS tool"
+            Label1.Text = "Display active TCP/IP connections and network protocol statistics"
         End If
         If ListBox1.SelectedItem = "NLTEST" Then
             Label1.Text = "Command line Netlogon management tool"

@@ -1,4 +1,4 @@
-''' <summary>Job 16: the Command Center list, docked in Panel1 and beside the window.</summary>
+''' <summary>The Command Center list, docked in Panel1 and beside the window.</summary>
 Public Class CommandCenterTests
 
     ''' <summary>Selects item in list, double clicks it and returns what went into the empty editor.</summary>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports MyProject = WindowsApplication1.My.MyProject
 Imports MySettings = WindowsApplication1.My.MySettings
 
-''' <summary>One test for each job of the editor window, through Form1's menu and toolbar.</summary>
+''' <summary>The editor window, through Form1's menu and toolbar.</summary>
 Public Class EditorTests
 
     Private Shared Function TempFile(text As String) As String

@@ -36,9 +36,7 @@ Public Class Form1
             OpenFileDialog1.ShowDialog()
             Dim reader As System.IO.StreamReader
             reader = IO.File.OpenText(OpenFileDialog1.FileName)
-            Dim textstr As String = reader.ReadToEnd
-
-            TextBox1.Text = textstr
+            TextBox1.Text = reader.ReadToEnd
             filenametx.Text = OpenFileDialog1.FileName
             Me.Text = "Tasty Batter Pro" + " - " + System.IO.Path.GetFileName(filenametx.Text)
             reader.Close()
@@ -308,9 +306,7 @@ Public Class Form1
             OpenFileDialog1.ShowDialog()
             Dim reader As System.IO.StreamReader
             reader = IO.File.OpenText(OpenFileDialog1.FileName)
-            Dim textstr As String = reader.ReadToEnd
-
-            TextBox1.Text = textstr
+            TextBox1.Text = reader.ReadToEnd
             filenametx.Text = OpenFileDialog1.FileName
             Me.Text = "Tasty Batter Pro" + " - " + System.IO.Path.GetFileName(filenametx.Text)
             reader.Close()
@@ -383,17 +379,13 @@ Public Class Form1
                 OpenFileDialog1.FileName = ToolStripComboBox1.SelectedItem
                 Dim reader As System.IO.StreamReader
                 reader = IO.File.OpenText("Samples\MathApp\" + OpenFileDialog1.FileName + ".bat")
-                Dim textstr As String = reader.ReadToEnd
-
-                TextBox1.Text = textstr
+                TextBox1.Text = reader.ReadToEnd
                 reader.Close()
             Else
                 OpenFileDialog1.FileName = ToolStripComboBox1.SelectedItem
                 Dim reader As System.IO.StreamReader
                 reader = IO.File.OpenText("Samples\" + OpenFileDialog1.FileName + ".bat")
-                Dim textstr As String = reader.ReadToEnd
-
-                TextBox1.Text = textstr
+                TextBox1.Text = reader.ReadToEnd
                 reader.Close()
             End If
         Catch ex As Exception
